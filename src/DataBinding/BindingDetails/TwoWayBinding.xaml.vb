@@ -5,8 +5,7 @@ Public Class TwoWayBinding
     Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs)
         ' TextBox3 binds with UpdateSourceTrigger=Explicit, so Slider3 changes only when
         ' UpdateSource runs.
-        Dim bindingExpression As bindingExpression = CType(TextBox3.GetBindingExpression(System.Windows.Controls.TextBox.TextProperty), BindingExpression)
-        bindingExpression.UpdateSource()
+        TextBox3.GetBindingExpression(System.Windows.Controls.TextBox.TextProperty).UpdateSource()
     End Sub
 End Class
 End Namespace
