@@ -1,5 +1,3 @@
-Imports System.Windows.Data
-
 Namespace DataBinding.BindingDetails
 Public Class TwoWayBinding
     Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs)
